@@ -773,7 +773,7 @@ Partial Class Principal
         Me.WebBrowser1.Name = "WebBrowser1"
         Me.WebBrowser1.Size = New System.Drawing.Size(866, 635)
         Me.WebBrowser1.TabIndex = 9
-        Me.WebBrowser1.Url = New System.Uri("http:\\www.energy-institute.example", System.UriKind.Absolute)
+        Me.WebBrowser1.Url = New System.Uri("http://www.energy-institute.example", System.UriKind.Absolute)
         '
         'PictureBox23
         '

@@ -167,12 +167,12 @@ Partial Public Class Principal
         ' help are therefore found only when the program starts from its own folder.
         FileName = Directory.GetCurrentDirectory()
 
-        ' Each path ends with a backslash, so file names are appended directly, for example
-        ' Directory_Data & "Ballons.xml".
-        Directory_Data = FileName + "\Data\"
-        Directory_Etudes = FileName + "\Etudes\"
-        Directory_Calcul = FileName + "\Calcul\"
-        Directory_Images = FileName + "\Images\"
+        ' Each path ends with the platform's separator, so file names are appended directly, for
+        ' example Directory_Data & "Ballons.xml".
+        Directory_Data = Path.Combine(FileName, "Data") + Path.DirectorySeparatorChar
+        Directory_Etudes = Path.Combine(FileName, "Etudes") + Path.DirectorySeparatorChar
+        Directory_Calcul = Path.Combine(FileName, "Calcul") + Path.DirectorySeparatorChar
+        Directory_Images = Path.Combine(FileName, "Images") + Path.DirectorySeparatorChar
 
         Charge_Station_Meteo()
         ChangeBallon = False

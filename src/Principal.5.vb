@@ -26,7 +26,7 @@ Partial Public Class Principal
         MaitreOuvrage.Text = Project.InfoGen.MaitreOuvrage
         EtudeRealiseePar.Text = Project.InfoGen.EtudeRealiseePar
 
-        DateTime.Text = Project.InfoGen.DateProjet
+        DateTime.Value = Project.InfoGen.DateProjet
 
         'Données climatiques
         If (Project.Meteo.IdStation < 1000) Then

@@ -288,7 +288,7 @@ Partial Public Class Principal
             MessageBox.Show("Enregistrer au préalable l'étude", "Etude non sauvegardée")
             Exit Sub
         End If
-        AffichageResultats2.ShowDialog()
+        AffichageResultats.ShowDialog()
 
     End Sub
 

@@ -1,0 +1,113 @@
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' The program's forms live on one thread with its message loop, as they do in the program. The
+''' tests hand their steps to that thread. A modal window that opens meanwhile (message box, file
+''' dialog, results sheet) is given to SurDialogue, whose default notes a message box's text and
+''' answers Reponse.
+''' </summary>
+Public Module Ecran
+
+    Public Dossier As String
+    Public Messages As New List(Of String)
+    Public Reponse As DialogResult = DialogResult.No
+    Public SurDialogue As Action(Of Form)
+
+    Private hote As Form
+    Private fin As Boolean
+    Private ReadOnly vus As New HashSet(Of Form)
+
+    ''' <summary>The default instance that AffichageResultats reads.</summary>
+    Public ReadOnly Property Principal As Evredex.Principal
+        Get
+            Return Evredex.My.MyProject.Forms.Principal
+        End Get
+    End Property
+
+    Public Sub Executer(ByVal etape As Action)
+        Demarrer()
+        Dim erreur As Exception = Nothing
+        hote.Invoke(Sub()
+                        Try
+                            etape()
+                        Catch ex As Exception
+                            erreur = ex
+                        End Try
+                    End Sub)
+        If erreur IsNot Nothing Then Throw New TargetInvocationException(erreur)
+    End Sub
+
+    ''' <summary>Runs a step with every dialog it opens handled by dialogue, or answered reponse, and returns their texts.</summary>
+    Public Function Dialogues(ByVal etape As Action, Optional ByVal reponse As DialogResult = DialogResult.No, Optional ByVal dialogue As Action(Of Form) = Nothing) As List(Of String)
+        Messages.Clear()
+        Ecran.Reponse = reponse
+        SurDialogue = dialogue
+        Try
+            Executer(etape)
+        Finally
+            SurDialogue = Nothing
+        End Try
+        Return New List(Of String)(Messages)
+    End Function
+
+    Public Function TexteMessage(ByVal f As Form) As String
+        Dim champ = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Return If(champ Is Nothing, f.Text, CStr(champ.GetValue(f)))
+    End Function
+
+    Private Sub Demarrer()
+        If hote IsNot Nothing Then Return
+        Dim pret As New ManualResetEvent(False)
+        Dim fil As New Thread(Sub()
+                                  hote = New Form With {.ShowInTaskbar = False}
+                                  Dim horloge As New System.Windows.Forms.Timer With {.Interval = 100}
+                                  AddHandler horloge.Tick, AddressOf Surveiller
+                                  horloge.Start()
+                                  Dim poignee = hote.Handle
+                                  pret.Set()
+                                  Do Until fin
+                                      Application.DoEvents()
+                                      Thread.Sleep(10)
+                                  Loop
+                              End Sub)
+        fil.SetApartmentState(ApartmentState.STA)
+        fil.IsBackground = True
+        fil.Start()
+        pret.WaitOne()
+        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub()
+                                                             fin = True
+                                                             fil.Join()
+                                                         End Sub
+        Executer(AddressOf Ouvrir)
+    End Sub
+
+    ''' <summary>Lays the program's Data/ and Calcul/ in a folder of the tests' own and starts Principal from it.</summary>
+    Private Sub Ouvrir()
+        Dim programme = AppDomain.CurrentDomain.BaseDirectory
+        Dossier = Path.Combine(Path.GetTempPath(), "evredex-tests-" & Guid.NewGuid().ToString("N"))
+        For Each sousDossier In {"Data", "Calcul", "Etudes"}
+            Directory.CreateDirectory(Path.Combine(Dossier, sousDossier))
+            If Not Directory.Exists(Path.Combine(programme, sousDossier)) Then Continue For
+            For Each fichier In Directory.GetFiles(Path.Combine(programme, sousDossier))
+                File.Copy(fichier, Path.Combine(Dossier, sousDossier, Path.GetFileName(fichier)))
+            Next
+        Next
+        Directory.SetCurrentDirectory(Dossier)
+        Principal.Show()
+    End Sub
+
+    Private Sub Surveiller(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f Is hote OrElse Not f.Modal OrElse Not f.Visible OrElse vus.Contains(f) Then Continue For
+            vus.Add(f)
+            If SurDialogue IsNot Nothing Then
+                SurDialogue(f)
+            Else
+                Messages.Add(TexteMessage(f))
+                f.DialogResult = Reponse
+            End If
+        Next
+    End Sub
+
+End Module
