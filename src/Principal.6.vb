@@ -167,6 +167,9 @@ Partial Public Class Principal
         Azimuth.TextChanged, _
         Slope.TextChanged, _
         TConsAppoint.TextChanged, _
+        NomProjet.TextChanged, Ville.TextChanged, DateTime.ValueChanged, StationMeteo.SelectedIndexChanged, NbEtageBox.SelectedIndexChanged, _
+        NbLogement1.TextChanged, NbLogement2.TextChanged, NbLogement3.TextChanged, NbLogement4.TextChanged, _
+        TypeLogement1.SelectedIndexChanged, TypeLogement2.SelectedIndexChanged, TypeLogement3.SelectedIndexChanged, TypeLogement4.SelectedIndexChanged, _
         TconsECS.TextChanged
 
         ' This handler rebuilds the whole Project from every control, not just from the one that

@@ -56,6 +56,30 @@ Public Module Ecran
         Return If(champ Is Nothing, f.Text, CStr(champ.GetValue(f)))
     End Function
 
+    ''' <summary>What a user's click does: the control's Click event.</summary>
+    Public Sub Cliquer(ByVal c As Control)
+        Invoquer(c, "OnClick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>What leaving a field does: Validating, then Validated when it is not cancelled.</summary>
+    Public Function Valider(ByVal c As Control) As Boolean
+        Dim e As New ComponentModel.CancelEventArgs
+        Invoquer(c, "OnValidating", e)
+        If Not e.Cancel Then Invoquer(c, "OnValidated", EventArgs.Empty)
+        Return Not e.Cancel
+    End Function
+
+    ''' <summary>Answers a file dialog as a user does: types the name and presses its Open or Save button.</summary>
+    Public Sub ChoisirFichier(ByVal f As Form, ByVal chemin As String)
+        Dim boutons = f.Controls.OfType(Of Button)().Where(Function(b) b.Text = "Open" OrElse b.Text = "Save")
+        f.Controls.OfType(Of ComboBox)().First(Function(c) c.Text = "").Text = chemin
+        boutons.First().PerformClick()
+    End Sub
+
+    Private Sub Invoquer(ByVal c As Control, ByVal methode As String, ByVal e As EventArgs)
+        c.GetType().GetMethod(methode, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
+    End Sub
+
     Private Sub Demarrer()
         If hote IsNot Nothing Then Return
         Dim pret As New ManualResetEvent(False)
