@@ -347,12 +347,15 @@ Partial Public Class Principal
             FileNameMeteo = OpenFileDialog_FichierClimatique.FileName
 
 
+            Dim FichierPrecedent As String = Project.Meteo.fichier
             Project.Meteo.fichier = FileNameMeteo   'Mis a jour du nom du fichier dans l'étude
             ' Only the file name is shown, while the full path is kept in Project.Meteo.fichier
             ' for reloading.
             Me.Label_NomFichierClimatique.Text = OpenFileDialog_FichierClimatique.SafeFileName 'MAJ du label correspondant dans la fenetre principal
 
             Call VerificationFichierMeteo()
+            ' A rejected file leaves the study's climate as it was.
+            If MessageMeteo <> "OK" Then Project.Meteo.fichier = FichierPrecedent
 
         End If
     End Sub

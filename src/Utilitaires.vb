@@ -139,7 +139,7 @@ Public Module Utilitaires
 
         Dim ContenuChamp As String
 
-        Dim NumDeLigne, NumDeJour, IrrGHS, IrrDHS, TempExt, HumRel, TempEau, Valeur As Single
+        Dim NumDeLigne, NumDeJour, IrrGHS, IrrDHS, TempExt, HumRel, TempEau As Single
         Dim j As Integer
         Dim ContenuEnreg As String
         Dim buffer, LigneATraiter As Integer
@@ -242,10 +242,10 @@ Public Module Utilitaires
                     ' ON LIT LA COLONNNE N° 2 : IRRADIANCE GLOBALE HORIZONTALE
                     Try
                         IrrGHS = Convert.ToSingle(Tableau(LigneATraiter - 2, 2), cultEng)
-                        If Valeur < 0 Then
+                        If IrrGHS < 0 Then
                             message = "ErreurSurColonneIrradGlob"
                         End If
-                        If Valeur > 1200 Then
+                        If IrrGHS > 1200 Then
                             message = "ErreurSurColonneIrradGlob"
                         End If
 
@@ -259,10 +259,10 @@ Public Module Utilitaires
                     ' ON LIT LA COLONNNE N° 3 : IRRADIANCE DIFFUSE HORIZONTALE
                     Try
                         IrrDHS = Convert.ToSingle(Tableau(LigneATraiter - 2, 3), cultEng)
-                        If Valeur < 0 Then
+                        If IrrDHS < 0 Then
                             message = "ErreurSurColonneIrradDiffus"
                         End If
-                        If Valeur > 1200 Then
+                        If IrrDHS > 1200 Then
                             message = "ErreurSurColonneIrradDiffus"
                         End If
 
@@ -273,10 +273,10 @@ Public Module Utilitaires
                     ' ON LIT LA COLONNNE N° 4 : TEMPERATURE DE L'AIR EXTERIEUR
                     Try
                         TempExt = Convert.ToSingle(Tableau(LigneATraiter - 2, 4), cultEng)
-                        If Valeur < -15 Then
+                        If TempExt < -15 Then
                             message = "ErreurSurColonneTempExt"
                         End If
-                        If Valeur > 35 Then
+                        If TempExt > 35 Then
                             message = "ErreurSurColonneTempExt"
                         End If
 
@@ -291,10 +291,10 @@ Public Module Utilitaires
                     ' ON LIT LA COLONNNE N° 5 : HUMIDITE RELATIVE
                     Try
                         HumRel = Convert.ToSingle(Tableau(LigneATraiter - 2, 5), cultEng)
-                        If Valeur < 0 Then
+                        If HumRel < 0 Then
                             message = "ErreurSurColonneHumRelat"
                         End If
-                        If Valeur > 100 Then
+                        If HumRel > 100 Then
                             message = "ErreurSurColonneHumRelat"
                         End If
 
@@ -305,10 +305,10 @@ Public Module Utilitaires
                     ' ON LIT LA COLONNNE N° 6 : TEMPERATURE DE L'EAU FROIDE
                     Try
                         TempEau = Convert.ToSingle(Tableau(LigneATraiter - 2, 6), cultEng)
-                        If Valeur < 0 Then
+                        If TempEau < 0 Then
                             message = "ErreurSurColonneTempEauFroide"
                         End If
-                        If Valeur > 30 Then
+                        If TempEau > 30 Then
                             message = "ErreurSurColonneTempEauFroide"
                         End If
 

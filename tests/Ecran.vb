@@ -72,7 +72,9 @@ Public Module Ecran
     ''' <summary>Answers a file dialog as a user does: types the name and presses its Open or Save button.</summary>
     Public Sub ChoisirFichier(ByVal f As Form, ByVal chemin As String)
         Dim boutons = f.Controls.OfType(Of Button)().Where(Function(b) b.Text = "Open" OrElse b.Text = "Save")
-        f.Controls.OfType(Of ComboBox)().First(Function(c) c.Text = "").Text = chemin
+        f.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = chemin
+        ' Mono keeps the result of the dialog's last showing, and a click that sets the same result does not close it.
+        f.DialogResult = DialogResult.None
         boutons.First().PerformClick()
     End Sub
 
@@ -121,11 +123,12 @@ Public Module Ecran
         Principal.Show()
     End Sub
 
+    ''' <summary>Hands each modal window to SurDialogue once each time it is shown.</summary>
     Private Sub Surveiller(ByVal sender As Object, ByVal e As EventArgs)
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If f Is hote OrElse Not f.Modal OrElse Not f.Visible OrElse vus.Contains(f) Then Continue For
-            vus.Add(f)
-            If SurDialogue IsNot Nothing Then
+        Dim ouvertes = Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot hote AndAlso f.Modal AndAlso f.Visible).ToList()
+        vus.RemoveWhere(Function(f) Not ouvertes.Contains(f))
+        For Each f In ouvertes.Where(Function(o) vus.Add(o))
+            If SurDialogue IsNot Nothing AndAlso f.GetType().Name <> "MessageBoxForm" Then
                 SurDialogue(f)
             Else
                 Messages.Add(TexteMessage(f))
