@@ -194,14 +194,14 @@ Partial Public Class Principal
 
         Dim progress As Integer
 
-        If File.Exists(Directory_Calcul & "CESCI_M.EXE") Then
+        If File.Exists(Directory_Calcul & "cesci_m.exe") Then
 
             ChargementNoyauCalcul.Visible = True
             ChargementNoyauCalcul.Text = "Chargement du noyau de calcul"
             ChargementNoyauCalcul.Update()
 
             nproc.StartInfo.WorkingDirectory = Directory_Calcul
-            nproc.StartInfo.FileName = "cesci_m.exe"
+            nproc.StartInfo.FileName = Directory_Calcul & "cesci_m.exe"
             nproc.Start()
             rmtpid = nproc.Id
 
@@ -351,10 +351,10 @@ Partial Public Class Principal
             outputfile.Write(My.Resources.ResourceManager.GetObject(output))
         End Using
 
-        If File.Exists(Directory_Calcul & "CESCI_M.EXE") Then
+        If File.Exists(Directory_Calcul & "cesci_m.exe") Then
 
             nproc.StartInfo.WorkingDirectory = Directory_Calcul
-            nproc.StartInfo.FileName = "cesci_m.exe"
+            nproc.StartInfo.FileName = Directory_Calcul & "cesci_m.exe"
             ' The first engine is started without waiting. It runs while the deck is written and
             ' the second engine runs.
             nproc.Start()

@@ -110,6 +110,19 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
     Public Class DataPointCollection
         Inherits Collection(Of DataPoint)
 
+        ' The chart that shows these points, repainted when they change.
+        Friend Graphique As Control
+
+        Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As DataPoint)
+            MyBase.InsertItem(index, item)
+            If Graphique IsNot Nothing Then Graphique.Invalidate()
+        End Sub
+
+        Protected Overrides Sub ClearItems()
+            MyBase.ClearItems()
+            If Graphique IsNot Nothing Then Graphique.Invalidate()
+        End Sub
+
         Public Sub AddY(ByVal yValue As Object)
             AddXY(Count + 1, yValue)
         End Sub
@@ -133,16 +146,32 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         Public ReadOnly Property Points As New DataPointCollection
     End Class
 
+    Public Class SeriesCollection
+        Inherits Collection(Of Series)
+
+        Private ReadOnly graphique As Control
+
+        Friend Sub New(ByVal graphique As Control)
+            Me.graphique = graphique
+        End Sub
+
+        Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As Series)
+            MyBase.InsertItem(index, item)
+            item.Points.Graphique = graphique
+        End Sub
+    End Class
+
     Public Class Chart
         Inherits Control
         Implements ISupportInitialize
 
         Public ReadOnly Property ChartAreas As New Collection(Of ChartArea)
         Public ReadOnly Property Legends As New Collection(Of Legend)
-        Public ReadOnly Property Series As New Collection(Of Series)
+        Public ReadOnly Property Series As SeriesCollection
         Public ReadOnly Property Titles As New Collection(Of Title)
 
         Public Sub New()
+            Series = New SeriesCollection(Me)
             SetStyle(ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw, True)
             BackColor = Color.White
         End Sub
