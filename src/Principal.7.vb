@@ -215,7 +215,7 @@ Partial Public Class Principal
         '***************************************************************
         '*  calcul de l'énergie solaire totale entrant dans le ballon  *
         '***************************************************************
-        For j = 1 To 12
+        For j = 0 To 12
             Resultat.apport_solaire_ballon(j) = Resultat.apport_solaire(j) - Resultat.perte_tuyaux(j)
             ' When solar input and backup are both zero, this Single division gives NaN rather
             ' than throwing.
@@ -467,8 +467,8 @@ Partial Public Class Principal
         FileName = """" & Directory_Calcul & "CESCI.dck" & """ /n"
 
 
-        If System.IO.File.Exists("c:\TRNSYS17\EXE\TRNEXE.EXE") Then
-            p_TRNSYS = Process.Start("c:\TRNSYS17\EXE\TRNEXE.EXE", FileName)
+        If System.IO.File.Exists(My.Settings.TRNSYS_Exe) Then
+            p_TRNSYS = Process.Start(My.Settings.TRNSYS_Exe, FileName)
             Idproc = p_TRNSYS.Id
 
             ' This blocks the form until the simulator ends.

@@ -377,9 +377,9 @@ Partial Public Class Principal
         FileName = Chr(34) & Directory_Calcul & "CESCI.dck" & Chr(34) & " /n"
 
 
-        If File.Exists("c:\TRNSYS17\EXE\TRNEXE.EXE") Then
+        If File.Exists(My.Settings.TRNSYS_Exe) Then
 
-            newprocess = Process.Start("c:\TRNSYS17\EXE\TRNEXE.EXE", FileName)
+            newprocess = Process.Start(My.Settings.TRNSYS_Exe, FileName)
             rmtpid = newprocess.Id
 
             ' Blocks the form until the second engine exits.
@@ -396,6 +396,8 @@ Partial Public Class Principal
         NomFichier = Directory_Etudes & "resultat.csv"
         '***********************************************************************************************
 
+        ' The MATLAB kernel must have written its results before they are read.
+        If nproc.StartInfo.FileName <> "" Then nproc.WaitForExit()
         Call ChercherRemplacerFichierTexte(Directory_Calcul & "Resultat.xml", Directory_Calcul & "Resultat2.xml", "item", "float", Message)
         ' This pass and the previous one, which renames "item" to "float", make the result file
         ' match Resultat for the XmlSerializer. A file that still does not match throws, and

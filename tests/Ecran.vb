@@ -15,13 +15,15 @@ Public Module Ecran
     Public SurDialogue As Action(Of Form)
 
     Private hote As Form
+    Private fenetre As Evredex.Principal
     Private fin As Boolean
     Private ReadOnly vus As New HashSet(Of Form)
 
-    ''' <summary>The default instance that AffichageResultats reads.</summary>
+    ''' <summary>The default instance that AffichageResultats reads: My.Forms keeps one per thread, this is the program thread's.</summary>
     Public ReadOnly Property Principal As Evredex.Principal
         Get
-            Return Evredex.My.MyProject.Forms.Principal
+            Demarrer()
+            Return fenetre
         End Get
     End Property
 
@@ -108,11 +110,11 @@ Public Module Ecran
         Executer(AddressOf Ouvrir)
     End Sub
 
-    ''' <summary>Lays the program's Data/ and Calcul/ in a folder of the tests' own and starts Principal from it.</summary>
+    ''' <summary>Lays the program's folders (Data/, Calcul/, TRNSYS/) in a folder of the tests' own and starts Principal from it.</summary>
     Private Sub Ouvrir()
         Dim programme = AppDomain.CurrentDomain.BaseDirectory
         Dossier = Path.Combine(Path.GetTempPath(), "evredex-tests-" & Guid.NewGuid().ToString("N"))
-        For Each sousDossier In {"Data", "Calcul", "Etudes"}
+        For Each sousDossier In {"Data", "Calcul", "Etudes", "TRNSYS"}
             Directory.CreateDirectory(Path.Combine(Dossier, sousDossier))
             If Not Directory.Exists(Path.Combine(programme, sousDossier)) Then Continue For
             For Each fichier In Directory.GetFiles(Path.Combine(programme, sousDossier))
@@ -120,7 +122,10 @@ Public Module Ecran
             Next
         Next
         Directory.SetCurrentDirectory(Dossier)
-        Principal.Show()
+        ' Mono reads the settings from the entry program's file, here the test host's: point TRNSYS at the stand-in as Evredex.exe.config does.
+        Evredex.My.MySettings.Default("TRNSYS_Exe") = "TRNSYS/TRNEXE.exe"
+        fenetre = Evredex.My.MyProject.Forms.Principal
+        fenetre.Show()
     End Sub
 
     ''' <summary>Hands each modal window to SurDialogue once each time it is shown.</summary>

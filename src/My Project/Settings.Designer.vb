@@ -70,6 +70,14 @@ Namespace My
                 Return CType(Me("TRNSYS_Meteo"), Integer)
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("c:\TRNSYS17\EXE\TRNEXE.EXE")> _
+        Public ReadOnly Property TRNSYS_Exe() As String
+            Get
+                Return CType(Me("TRNSYS_Exe"), String)
+            End Get
+        End Property
     End Class
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
