@@ -14,7 +14,7 @@ Partial Public Class AffichageResultats
     Friend WithEvents LabelCO2evite As System.Windows.Forms.Label
     Friend WithEvents NbLog_Palier As System.Windows.Forms.TextBox
 
-    Private Sub AffichageResultats_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AffichageResultats_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         ' Numbers are written straight into Text and rely on implicit conversion, so the output
@@ -171,6 +171,24 @@ Partial Public Class AffichageResultats
         NoyauCalcul.Text = "Noyau de calcul : " + Principal.NoyauCalcul
 
 
+    End Sub
+
+    Private Sub Image_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Image.Click
+        ' Image de la fiche, nommée d'après l'étude sauvegardée comme l'export XML.
+        Dim nom As String = Principal.FileNameProject
+        If nom.Length > 6 Then
+            nom = nom.Remove(nom.Length - 6, 6)
+        End If
+        nom &= "_Fiche.wmf"
+
+        CaptureImage(Fiche, nom)
+
+        MessageBox.Show("Nom de fichier : " & nom, "Fichier Exporté")
+    End Sub
+
+    Private Sub QuitterToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuitterToolStripMenuItem1.Click
+        ' Fermer la fiche
+        Me.Close()
     End Sub
 
 End Class

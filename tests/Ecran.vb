@@ -46,7 +46,10 @@ Public Module Ecran
         Ecran.Reponse = reponse
         SurDialogue = dialogue
         Try
-            Executer(etape)
+            Executer(Sub()
+                         Oublier()
+                         etape()
+                     End Sub)
         Finally
             SurDialogue = Nothing
         End Try
@@ -130,9 +133,7 @@ Public Module Ecran
 
     ''' <summary>Hands each modal window to SurDialogue once each time it is shown.</summary>
     Private Sub Surveiller(ByVal sender As Object, ByVal e As EventArgs)
-        Dim ouvertes = Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot hote AndAlso f.Modal AndAlso f.Visible).ToList()
-        vus.RemoveWhere(Function(f) Not ouvertes.Contains(f))
-        For Each f In ouvertes.Where(Function(o) vus.Add(o))
+        For Each f In Oublier().Where(Function(o) vus.Add(o))
             If SurDialogue IsNot Nothing AndAlso f.GetType().Name <> "MessageBoxForm" Then
                 SurDialogue(f)
             Else
@@ -141,5 +142,12 @@ Public Module Ecran
             End If
         Next
     End Sub
+
+    ''' <summary>The modal windows open now; the others are forgotten, so that one shown again is handled again.</summary>
+    Private Function Oublier() As List(Of Form)
+        Dim ouvertes = Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot hote AndAlso f.Modal AndAlso f.Visible).ToList()
+        vus.RemoveWhere(Function(f) Not ouvertes.Contains(f))
+        Return ouvertes
+    End Function
 
 End Module
