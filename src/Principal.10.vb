@@ -261,7 +261,7 @@ Partial Public Class Principal
     ''' EnregistreBallon_Click. It appends the tank, rewrites the file and adds the tank to all five
     ''' combos without asking for confirmation.
     ''' </summary>
-    Private Sub EnregistreNouveauBallon_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles EnregistreNouveauBallon.Click, EnregistreNouveauCapteur.Click
+    Private Sub EnregistreNouveauBallon_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles EnregistreNouveauBallon.Click
         '---------------------------------------------
         ' On enregistre les nouvelles caractéristiques d'un ballon (nouveau ballon)
         '---------------------------------------------

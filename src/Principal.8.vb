@@ -576,7 +576,7 @@ Partial Public Class Principal
             mySerializerCapteur.Serialize(srCapt, Capteurs)
             srCapt.Close()
 
-            ChangeBallon = False
+            ChangeCapteur = False
 
         End If
 
