@@ -74,6 +74,16 @@ Public Module Ecran
         Return Not e.Cancel
     End Function
 
+    ''' <summary>Types a value into a field, checks that leaving it is refused with that message, then puts the old value back.</summary>
+    Public Sub Refuser(ByVal champ As TextBox, ByVal valeur As String, ByVal fin As String)
+        Dim ancien = champ.Text
+        champ.Text = valeur
+        Assert.False(Valider(champ))
+        Assert.Equal("La valeur saisie doit être " & fin, Principal.ErrorProvider.GetError(champ))
+        champ.Text = ancien
+        Assert.True(Valider(champ))
+    End Sub
+
     ''' <summary>Answers a file dialog as a user does: types the name and presses its Open or Save button.</summary>
     Public Sub ChoisirFichier(ByVal f As Form, ByVal chemin As String)
         Dim boutons = f.Controls.OfType(Of Button)().Where(Function(b) b.Text = "Open" OrElse b.Text = "Save")

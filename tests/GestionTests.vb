@@ -47,9 +47,8 @@ Public Class GestionTests
                          Assert.False(Principal.WebBrowserCapteur.Visible)
                          Assert.True(Principal.GraphRendementCapteur.Visible)
 
-                         Principal.TextEta0.Text = "0.95"
-                         Assert.False(Valider(Principal.TextEta0))
-                         Assert.Equal("La valeur saisie doit être inférieure à 0.9.", Principal.ErrorProvider.GetError(Principal.TextEta0))
+                         Refuser(Principal.TextEta0, "0.95", "inférieure à 0.9.")
+                         Refuser(Principal.TextSE, "16", "inférieure à 15.")
                          Principal.TextEta0.Text = "0.75"
                          Assert.True(Valider(Principal.TextEta0))
                      End Sub)
@@ -127,14 +126,8 @@ Public Class GestionTests
                          Principal.TextEchApp_HApp.Text = "0.7"
                          Principal.TextEchApp_HEchApp.Text = "0.75"
 
-                         For Each refus In {Tuple.Create(Principal.TextHauteur, "1001", "inférieure à 1000."), Tuple.Create(Principal.TextEchSol_HR, "1.5", "inférieure à 1.")}
-                             Dim ancien = refus.Item1.Text
-                             refus.Item1.Text = refus.Item2
-                             Assert.False(Valider(refus.Item1))
-                             Assert.Equal("La valeur saisie doit être " & refus.Item3, Principal.ErrorProvider.GetError(refus.Item1))
-                             refus.Item1.Text = ancien
-                             Assert.True(Valider(refus.Item1))
-                         Next
+                         Refuser(Principal.TextHauteur, "1001", "inférieure à 1000.")
+                         Refuser(Principal.TextEchSol_HR, "1.5", "inférieure à 1.")
                          Principal.TextModeleBallon.Text = "Ballon 200 l converti"
                      End Sub)
 

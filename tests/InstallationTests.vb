@@ -14,11 +14,7 @@ Public Class InstallationTests
                      Assert.Equal(2, Principal.Project.Building.NbLog_Palier)
                      Assert.Equal(55.0F, Principal.Project.Building.TconsECS)
 
-                     Principal.TConsAppoint.Text = "75"
-                     Assert.False(Valider(Principal.TConsAppoint))
-                     Assert.Equal("La valeur saisie doit être inférieure à 70.", Principal.ErrorProvider.GetError(Principal.TConsAppoint))
-                     Principal.TConsAppoint.Text = "65"
-                     Assert.True(Valider(Principal.TConsAppoint))
+                     Refuser(Principal.TConsAppoint, "75", "inférieure à 70.")
                      Assert.Equal("", Principal.ErrorProvider.GetError(Principal.TConsAppoint))
 
                      ' Every tank of the default study has hydraulic backup: only electricity mismatches it.
@@ -38,9 +34,7 @@ Public Class InstallationTests
                      Principal.InfoGene.SelectedTab = Principal.TabPage_Config
                      Principal.NbLogement1.Text = "7"
                      Assert.Equal(7, Principal.Project.Building.NbLogement1)
-                     Principal.NbLogement1.Text = "21"
-                     Assert.False(Valider(Principal.NbLogement1))
-                     Assert.Equal("La valeur saisie doit être inférieure à 20.", Principal.ErrorProvider.GetError(Principal.NbLogement1))
+                     Refuser(Principal.NbLogement1, "21", "inférieure à 20.")
 
                      Principal.TypeLogement2.SelectedIndex = 0
                      Assert.Equal("0", Principal.NbLogement2.Text)
@@ -83,17 +77,11 @@ Public Class InstallationTests
                      Assert.Equal("30", Principal.SEntreeTotale.Text)
                      Assert.Equal(12, Principal.Project.Collector.Nombre)
 
-                     For Each refus In {Tuple.Create(Principal.NombreCapteur, "0", "supérieure à 1."),
-                                        Tuple.Create(Principal.NombreCapteur, "1001", "inférieure à 1000."),
-                                        Tuple.Create(Principal.Slope, "91", "inférieure à 90."),
-                                        Tuple.Create(Principal.Azimuth, "-181", "supérieure à -180.")}
-                         Dim ancien = refus.Item1.Text
-                         refus.Item1.Text = refus.Item2
-                         Assert.False(Valider(refus.Item1))
-                         Assert.Equal("La valeur saisie doit être " & refus.Item3, Principal.ErrorProvider.GetError(refus.Item1))
-                         refus.Item1.Text = ancien
-                         Assert.True(Valider(refus.Item1))
-                     Next
+                     Refuser(Principal.NombreCapteur, "0", "supérieure à 1.")
+                     Refuser(Principal.NombreCapteur, "1001", "inférieure à 1000.")
+                     Refuser(Principal.NombreCapteur, "2.5", "une valeur entière.")
+                     Refuser(Principal.Slope, "91", "inférieure à 90.")
+                     Refuser(Principal.Azimuth, "-181", "supérieure à -180.")
                      Principal.Slope.Text = "30"
                      Principal.Azimuth.Text = "-20"
                      Assert.Equal(30.0F, Principal.Project.Collector.Slope)
