@@ -10,9 +10,9 @@ Imports System.Threading
 Public Module Ecran
 
     Public Dossier As String
-    Public Messages As New List(Of String)
-    Public Reponse As DialogResult = DialogResult.No
-    Public SurDialogue As Action(Of Form)
+    Private ReadOnly Messages As New List(Of String)
+    Private Reponse As DialogResult = DialogResult.No
+    Private SurDialogue As Action(Of Form)
 
     Private hote As Form
     Private fenetre As Evredex.Principal
