@@ -313,6 +313,10 @@ Partial Public Class Principal
         Initialize_Project()
         UpDate_Onglet()
         Effacage_resultats()
+
+        AffichageRapport.Enabled = False
+        AffichageRapport2.Enabled = False
+        ExportResultat.Enabled = False
     End Sub
 
     ''' <summary>

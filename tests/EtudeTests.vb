@@ -13,6 +13,9 @@ Public Class EtudeTests
                      Principal.Ville.Text = "Annecy"
                      Principal.TypeLogement2.SelectedIndex = 0
                      Principal.DataGridResultatsMensuels.Rows(3).Cells(2).Value = "123"
+                     Principal.ExportResultat.Enabled = True
+                     Principal.AffichageRapport.Enabled = True
+                     Principal.AffichageRapport2.Enabled = True
                      Principal.NouveauProjetToolStripMenuItem1.PerformClick()
 
                      Assert.Equal("20", Principal.NombreCapteur.Text)
@@ -22,6 +25,7 @@ Public Class EtudeTests
                      Assert.Equal("4", Principal.NbLogement2.Text)
                      Assert.Equal("", Principal.DataGridResultatsMensuels.Rows(3).Cells(2).Value)
                      Assert.Equal("", Principal.FileNameProject)
+                     Assert.False(Principal.ExportResultat.Enabled Or Principal.AffichageRapport.Enabled Or Principal.AffichageRapport2.Enabled)
                  End Sub)
     End Sub
 
@@ -88,6 +92,13 @@ Public Class EtudeTests
 
     <Fact>
     Public Sub Aide_SansFichierChm_DitQuIlManque()
+        Executer(Sub()
+                     For Each picto In {Principal.Help_DonneesGeo_Picto, Principal.Help_Batiment_Picto, Principal.Help_TempConsigne_Picto,
+                                        Principal.Help_Appartement1_Picto, Principal.Help_CapteursSolaires_Picto, Principal.Help_Matlab_Picto,
+                                        Principal.Help_Rapport_Picto, Principal.Help_Picto_Bilan, Principal.Help_Picto_Environnement, Principal.RechercheWeb_picto}
+                         Assert.Equal(New Drawing.Size(25, 25), picto.Size)
+                     Next
+                 End Sub)
         Dim messages = Dialogues(Sub()
                                      Principal.AfficherLaideToolStripMenuItem.PerformClick()
                                      Cliquer(Principal.Help_Batiment_Picto)
