@@ -16,6 +16,7 @@ Partial Public Class Principal
         ' On affiche dans les textbox les caractéristiques correspondant au Ballon choisi dans ComboBallon
         '---------------------------------------------
         '------- Infos générales
+        BallonAffiche = ComboBallon.SelectedIndex
         TextFabricantBallon.Text = Ballons(ComboBallon.SelectedIndex).Fabricant
         TextModeleBallon.Text = Ballons(ComboBallon.SelectedIndex).NomBallon
         ' Convert.ToString here and Convert.ToSingle on save both use the current culture, so a
@@ -146,7 +147,7 @@ Partial Public Class Principal
     End Sub
 
     ''' <summary>
-    ''' Overwrites the selected entry of Ballons in place, then rewrites the whole catalogue file.
+    ''' Overwrites the displayed entry of Ballons in place, then rewrites the whole catalogue file.
     ''' Choosing No changes nothing and leaves ChangeBallon as it was.
     ''' </summary>
     Private Sub EnregistreBallon_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles EnregistreBallon.Click
@@ -156,95 +157,95 @@ Partial Public Class Principal
         Result = MessageBox.Show("Etes-vous sûr d'enregistrer les modifications du ballon existant ?", "Enregistrer les modifications du ballon", MessageBoxButtons.YesNo)
         If Result = Windows.Forms.DialogResult.Yes Then
             'Infos générales
-            Ballons(ComboBallon.SelectedIndex).Fabricant = TextFabricantBallon.Text
-            Ballons(ComboBallon.SelectedIndex).NomBallon = TextModeleBallon.Text
+            Ballons(BallonAffiche).Fabricant = TextFabricantBallon.Text
+            Ballons(BallonAffiche).NomBallon = TextModeleBallon.Text
             ' A text that fails to convert throws here or below. Fields already assigned keep
             ' their new values in Ballons, and the file is not written.
-            Ballons(ComboBallon.SelectedIndex).Vtot = Convert.ToSingle(TextVolume.Text)
-            Ballons(ComboBallon.SelectedIndex).DiamBallon = Convert.ToSingle(TextDiametre.Text)
-            Ballons(ComboBallon.SelectedIndex).HauteurBallon = Convert.ToSingle(TextHauteur.Text)
+            Ballons(BallonAffiche).Vtot = Convert.ToSingle(TextVolume.Text)
+            Ballons(BallonAffiche).DiamBallon = Convert.ToSingle(TextDiametre.Text)
+            Ballons(BallonAffiche).HauteurBallon = Convert.ToSingle(TextHauteur.Text)
             'Pertes du réservoir
             If RadioPertes_UA.Checked = True Then
-                Ballons(ComboBallon.SelectedIndex).Pertes_Type = 0
+                Ballons(BallonAffiche).Pertes_Type = 0
             End If
             If RadioPertes_CE.Checked = True Then
-                Ballons(ComboBallon.SelectedIndex).Pertes_Type = 1
+                Ballons(BallonAffiche).Pertes_Type = 1
             End If
             If RadioPertes_CR.Checked = True Then
-                Ballons(ComboBallon.SelectedIndex).Pertes_Type = 2
+                Ballons(BallonAffiche).Pertes_Type = 2
             End If
             If RadioPertes_Theo.Checked = True Then
-                Ballons(ComboBallon.SelectedIndex).Pertes_Type = 3
+                Ballons(BallonAffiche).Pertes_Type = 3
             End If
             ' These three are written whatever loss type is chosen, so all three boxes must hold
             ' numbers.
-            Ballons(ComboBallon.SelectedIndex).Pertes_UA = Convert.ToSingle(TextPertes_UA.Text)
-            Ballons(ComboBallon.SelectedIndex).Pertes_CE = Convert.ToSingle(TextPertes_CE.Text)
-            Ballons(ComboBallon.SelectedIndex).Pertes_CR = Convert.ToSingle(TextPertes_CR.Text)
+            Ballons(BallonAffiche).Pertes_UA = Convert.ToSingle(TextPertes_UA.Text)
+            Ballons(BallonAffiche).Pertes_CE = Convert.ToSingle(TextPertes_CE.Text)
+            Ballons(BallonAffiche).Pertes_CR = Convert.ToSingle(TextPertes_CR.Text)
             If RadioPertes_Theo.Checked = True Then
-                Ballons(ComboBallon.SelectedIndex).Pertes_LambdaIso = Convert.ToSingle(TextPertes_LambdaIso.Text)
-                Ballons(ComboBallon.SelectedIndex).Pertes_EpIso = Convert.ToSingle(TextPertes_EpIso.Text)
+                Ballons(BallonAffiche).Pertes_LambdaIso = Convert.ToSingle(TextPertes_LambdaIso.Text)
+                Ballons(BallonAffiche).Pertes_EpIso = Convert.ToSingle(TextPertes_EpIso.Text)
             Else
                 ' -1 is stored for the insulation fields whenever the theoretical option is not
                 ' chosen. The exchanger, electric and PAC groups below follow the same pattern.
-                Ballons(ComboBallon.SelectedIndex).Pertes_LambdaIso = -1
-                Ballons(ComboBallon.SelectedIndex).Pertes_EpIso = -1
+                Ballons(BallonAffiche).Pertes_LambdaIso = -1
+                Ballons(BallonAffiche).Pertes_EpIso = -1
             End If
             'Echangeur solaire
             If RadioEchSol_UA.Checked = True Then
-                Ballons(ComboBallon.SelectedIndex).EchSol_Type = 0
+                Ballons(BallonAffiche).EchSol_Type = 0
             End If
             If RadioEchSol_Surf.Checked = True Then
-                Ballons(ComboBallon.SelectedIndex).EchSol_Type = 1
+                Ballons(BallonAffiche).EchSol_Type = 1
             End If
-            Ballons(ComboBallon.SelectedIndex).EchSol_UA = Convert.ToSingle(TextEchSol_UA.Text)
-            Ballons(ComboBallon.SelectedIndex).EchSol_Surf = Convert.ToSingle(TextEchSol_Surf.Text)
-            Ballons(ComboBallon.SelectedIndex).hr_Ech_Sol = Convert.ToSingle(TextEchSol_HR.Text)
+            Ballons(BallonAffiche).EchSol_UA = Convert.ToSingle(TextEchSol_UA.Text)
+            Ballons(BallonAffiche).EchSol_Surf = Convert.ToSingle(TextEchSol_Surf.Text)
+            Ballons(BallonAffiche).hr_Ech_Sol = Convert.ToSingle(TextEchSol_HR.Text)
             'Appoint
             If Radio_AppointHydrau.Checked = True Then
-                Ballons(ComboBallon.SelectedIndex).Type_Appoint = 0
+                Ballons(BallonAffiche).Type_Appoint = 0
             End If
             If Radio_AppointElec.Checked = True Then
-                Ballons(ComboBallon.SelectedIndex).Type_Appoint = 1
+                Ballons(BallonAffiche).Type_Appoint = 1
             End If
             If Radio_AppointPAC.Checked = True Then
-                Ballons(ComboBallon.SelectedIndex).Type_Appoint = 2
+                Ballons(BallonAffiche).Type_Appoint = 2
             End If
             'Appoint hydraulique
             If Radio_AppointHydrau.Checked = True Then
                 If RadioEchApp_UA.Checked = True Then
-                    Ballons(ComboBallon.SelectedIndex).EchApp_Type = 0
+                    Ballons(BallonAffiche).EchApp_Type = 0
                 End If
                 If RadioEchApp_Surf.Checked = True Then
-                    Ballons(ComboBallon.SelectedIndex).EchApp_Type = 1
+                    Ballons(BallonAffiche).EchApp_Type = 1
                 End If
                 ' Pos_App comes from TextEchApp_HApp for hydraulic backup and from TextBox_HRElec
                 ' for electric backup; with PAC it keeps its previous value.
-                Ballons(ComboBallon.SelectedIndex).Pos_App = Convert.ToSingle(TextEchApp_HApp.Text)
-                Ballons(ComboBallon.SelectedIndex).EchApp_UA = Convert.ToSingle(TextEchApp_UA.Text)
-                Ballons(ComboBallon.SelectedIndex).EchApp_Surf = Convert.ToSingle(TextEchApp_Surf.Text)
-                Ballons(ComboBallon.SelectedIndex).hr_Ech_Ap = Convert.ToSingle(TextEchApp_HEchApp.Text)
+                Ballons(BallonAffiche).Pos_App = Convert.ToSingle(TextEchApp_HApp.Text)
+                Ballons(BallonAffiche).EchApp_UA = Convert.ToSingle(TextEchApp_UA.Text)
+                Ballons(BallonAffiche).EchApp_Surf = Convert.ToSingle(TextEchApp_Surf.Text)
+                Ballons(BallonAffiche).hr_Ech_Ap = Convert.ToSingle(TextEchApp_HEchApp.Text)
             Else
-                Ballons(ComboBallon.SelectedIndex).EchApp_UA = -1
-                Ballons(ComboBallon.SelectedIndex).EchApp_Surf = -1
+                Ballons(BallonAffiche).EchApp_UA = -1
+                Ballons(BallonAffiche).EchApp_Surf = -1
             End If
             'Apoint électrique
             If Radio_AppointElec.Checked = True Then
-                Ballons(ComboBallon.SelectedIndex).Pos_App = Convert.ToSingle(TextBox_HRElec.Text)
-                Ballons(ComboBallon.SelectedIndex).P_Relec = Convert.ToSingle(TextBox_PRElec.Text)
+                Ballons(BallonAffiche).Pos_App = Convert.ToSingle(TextBox_HRElec.Text)
+                Ballons(BallonAffiche).P_Relec = Convert.ToSingle(TextBox_PRElec.Text)
             Else
-                Ballons(ComboBallon.SelectedIndex).P_Relec = -1
+                Ballons(BallonAffiche).P_Relec = -1
             End If
             'Apoint PAC
             If Radio_AppointPAC.Checked = True Then
-                Ballons(ComboBallon.SelectedIndex).hr_PAC_bas = Convert.ToSingle(TextBox_HPAC_Bas.Text)
-                Ballons(ComboBallon.SelectedIndex).hr_PAC_haut = Convert.ToSingle(TextBox_HPAC_Haut.Text)
+                Ballons(BallonAffiche).hr_PAC_bas = Convert.ToSingle(TextBox_HPAC_Bas.Text)
+                Ballons(BallonAffiche).hr_PAC_haut = Convert.ToSingle(TextBox_HPAC_Haut.Text)
             Else
-                Ballons(ComboBallon.SelectedIndex).hr_PAC_bas = -1
-                Ballons(ComboBallon.SelectedIndex).hr_PAC_haut = -1
+                Ballons(BallonAffiche).hr_PAC_bas = -1
+                Ballons(BallonAffiche).hr_PAC_haut = -1
             End If
             'Température de consigne de l'ECS
-            Ballons(ComboBallon.SelectedIndex).TconsAppoint = Convert.ToSingle(Text_TCons_App.Text)
+            Ballons(BallonAffiche).TconsAppoint = Convert.ToSingle(Text_TCons_App.Text)
             'Ecriture dans le fichier xml
             Dim FLUX As New StreamWriter(Directory_Data & "Ballons.xml")
             Dim reader As New XmlSerializer(GetType(List(Of Ballon)))

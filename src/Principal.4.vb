@@ -263,10 +263,10 @@ Partial Public Class Principal
                     SaveFileDialog.InitialDirectory = Directory_Etudes
 
                     ' Repeats until a file is saved or the user agrees to leave unsaved. With an
-                    ' empty name, answering No to that prompt opens the save dialog again.
+                    ' empty name or a cancelled dialog, answering No to that prompt opens the save
+                    ' dialog again.
                     Do While FileNameProject = "" And Enregistrer = True
-                        SaveFileDialog.ShowDialog()
-                        FileNameProject = SaveFileDialog.FileName
+                        If SaveFileDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then FileNameProject = SaveFileDialog.FileName
                         If FileNameProject = "" Then
                             Result = MessageBox.Show("Aucun nom de fichier spécifé. Voulez-vous quitter sans enregistrer ?", "Enregistrer les modifications", MessageBoxButtons.YesNo)
                             If Result = System.Windows.Forms.DialogResult.Yes Then
@@ -458,7 +458,7 @@ Partial Public Class Principal
 
         OpenFileDialog.InitialDirectory = Directory_Etudes
 
-        ' Only OK loads a file. The results are cleared whichever button closes the dialog.
+        ' Only OK loads a file and clears the results.
         If OpenFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
             FileNameProject = OpenFileDialog.FileName
             Charge_Project(FileNameProject)
@@ -469,9 +469,9 @@ Partial Public Class Principal
             ExportResultat.Enabled = False
             ProgressBar1.Visible = False
             ChargementNoyauCalcul.Visible = False
-        End If
 
-        Effacage_resultats()
+            Effacage_resultats()
+        End If
     End Sub
 
     Private Sub SauvegarderToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles SauvegarderToolStripMenuItem.Click
@@ -479,16 +479,14 @@ Partial Public Class Principal
 
         SaveFileDialog.InitialDirectory = Directory_Etudes
 
-        ' A project name is turned into a relative path such as "Residence.cesci". That path is
-        ' resolved against the working directory, not Directory_Etudes. The save dialog is used
-        ' only when the project has no name.
+        ' A project name is turned into a file such as "Residence.cesci" in Directory_Etudes. The
+        ' save dialog is used only when the project has no name.
         If FileNameProject = "" Then
             If Project.InfoGen.Nom <> "" Then
-                FileNameProject = Project.InfoGen.Nom & ".cesci"
+                FileNameProject = Directory_Etudes & Project.InfoGen.Nom & ".cesci"
             Else
-                ' If the dialog is cancelled, FileName stays as it was, possibly empty. An empty
-                ' path makes the StreamWriter constructor throw.
-                SaveFileDialog.ShowDialog()
+                ' Cancelling the dialog saves nothing.
+                If SaveFileDialog.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
                 FileNameProject = SaveFileDialog.FileName
             End If
 
@@ -522,13 +520,12 @@ Partial Public Class Principal
     End Sub
 
     ''' <summary>
-    ''' The chosen name is used as given, even if the dialog is cancelled. The same empty-path case
-    ''' as above applies.
+    ''' The chosen name is used as given; cancelling the dialog saves nothing.
     ''' </summary>
     Private Sub SauvergarderSousToolStripMenuItem1_Click(sender As Object, e As System.EventArgs) Handles SauvergarderSousToolStripMenuItem1.Click
         ' Sauvegarde le projet dans le répertoire Etudes
         SaveFileDialog.InitialDirectory = Directory_Etudes
-        SaveFileDialog.ShowDialog()
+        If SaveFileDialog.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         FileNameProject = SaveFileDialog.FileName
 
         Sauve_Project(FileNameProject)

@@ -240,8 +240,8 @@ Partial Public Class Principal
     ' Vérif de la gestion correcte du radiobouton Donnée Climatique . Utilisation du radio_button Biblio pour affecter tout le monde via son handle
     Private Sub RadioButton_DonneesClimatiques_Changed(sender As Object, e As System.EventArgs) Handles RadioButton_DonneesClimatiques_Fichier.Click, RadioButton_DonneesClimatiques_Biblio.Click
         ' The handler is bound to Click, not CheckedChanged, so it runs only on user clicks.
-        ' Changing the source only toggles visibility and marks the study changed; Project.Meteo
-        ' is updated only after a file passes VerificationFichierMeteo.
+        ' Choosing the library takes its selected station into Project.Meteo at once; a file
+        ' source is stored only after a file passes VerificationFichierMeteo.
         If UpDate_Onglet_Info Then Return
 
         If Me.RadioButton_DonneesClimatiques_Biblio.Checked = False Then
@@ -252,6 +252,7 @@ Partial Public Class Principal
             Me.StationMeteo.Visible = True
             Me.GroupBox_DonneesClimatiques_Fichier.Visible = False
             ChangeEtude = True
+            Call Change_Projet(sender, e)
         End If
     End Sub
 

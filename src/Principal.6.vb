@@ -386,12 +386,12 @@ Partial Public Class Principal
             Project.Collector.b0 = Capteurs(Project.Collector.IdCollector).b0
             Project.Collector.C_SE = Capteurs(Project.Collector.IdCollector).C_SE
 
-            ' An empty field counts as zero capteurs.
-            If NombreCapteur.Text <> "" Then
+            ' An empty or non-numeric field counts as zero capteurs.
+            Try
                 Project.Collector.Nombre = NombreCapteur.Text
-            Else
+            Catch ex As Exception
                 Project.Collector.Nombre = 0
-            End If
+            End Try
             Try
                 Project.Collector.Slope = Convert.ToSingle(Slope.Text)
             Catch ex As Exception

@@ -12,6 +12,7 @@ Partial Public Class Principal
     Private Sub ConsoRef_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ConsoRef1.Validating, ConsoRef2.Validating, ConsoRef3.Validating, ConsoRef4.Validating
         Dim ConsoBase As Single
         Dim ValMax, ValMin As Single
+        Dim Conso As Single
         Dim BInf, BSup As Integer
         BInf = 20
         BSup = 250
@@ -101,10 +102,12 @@ Partial Public Class Principal
         BInf = ValMin
         BSup = ValMax
 
+        ' Empty or non-numeric text counts as 0 l/d, as in Change_Projet.
+        Single.TryParse(sender.Text, Conso)
         If sender Is ConsoRef1 Then
-            ' The Text is converted to a number for this comparison. Out of range only shows the
-            ' warning icon: e.Cancel is never set, so focus is not held.
-            If ConsoRef1.Text < ValMin Or ConsoRef1.Text > ValMax Then
+            ' Out of range only shows the warning icon: e.Cancel is never set, so focus is not
+            ' held.
+            If Conso < ValMin Or Conso > ValMax Then
                 Conso1_Icon.Visible = True
                 ' Floor(x + 0.5) rounds half up, so 67.5 is shown as 68.
                 ToolTip1.SetToolTip(Conso1_Icon, "La recommandation SOCOL est de " & Math.Floor(CDec(ConsoBase + 0.5)) & " l/j")
@@ -112,21 +115,21 @@ Partial Public Class Principal
                 Conso1_Icon.Visible = False
             End If
         ElseIf sender Is ConsoRef2 Then
-            If ConsoRef2.Text < ValMin Or ConsoRef2.Text > ValMax Then
+            If Conso < ValMin Or Conso > ValMax Then
                 Conso2_Icon.Visible = True
                 ToolTip1.SetToolTip(Conso2_Icon, "La recommandation SOCOL est de " & Math.Floor(CDec(ConsoBase + 0.5)) & " l/j")
             Else
                 Conso2_Icon.Visible = False
             End If
         ElseIf sender Is ConsoRef3 Then
-            If ConsoRef3.Text < ValMin Or ConsoRef3.Text > ValMax Then
+            If Conso < ValMin Or Conso > ValMax Then
                 Conso3_Icon.Visible = True
                 ToolTip1.SetToolTip(Conso3_Icon, "La recommandation SOCOL est de " & Math.Floor(CDec(ConsoBase + 0.5)) & " l/j")
             Else
                 Conso3_Icon.Visible = False
             End If
         ElseIf sender Is ConsoRef4 Then
-            If ConsoRef4.Text < ValMin Or ConsoRef4.Text > ValMax Then
+            If Conso < ValMin Or Conso > ValMax Then
                 Conso4_Icon.Visible = True
                 ToolTip1.SetToolTip(Conso4_Icon, "La recommandation SOCOL est de " & Math.Floor(CDec(ConsoBase + 0.5)) & " l/j")
             Else
@@ -457,9 +460,14 @@ Partial Public Class Principal
             FichierMeteo = FichierMeteo.Replace("-", "_")
             FileMeteo = Directory_Calcul & "meteo.txt"
 
-            Using writer As StreamWriter = New StreamWriter(FileMeteo, False, System.Text.Encoding.Default)
-                writer.Write(My.Resources.ResourceManager.GetObject(FichierMeteo))
-            End Using
+            ' A weather file of the user's (1000) is copied, as for the MATLAB kernel.
+            If Project.Meteo.IdStation < 1000 Then
+                Using writer As StreamWriter = New StreamWriter(FileMeteo, False, System.Text.Encoding.Default)
+                    writer.Write(My.Resources.ResourceManager.GetObject(FichierMeteo))
+                End Using
+            Else
+                FileCopy(Project.Meteo.fichier, FileMeteo)
+            End If
 
         End If
 
@@ -477,6 +485,7 @@ Partial Public Class Principal
             If p_TRNSYS.HasExited Then
                 exitCode_mod = p_TRNSYS.ExitCode
             End If
+            p_TRNSYS.Close()
         Else
             MessageBox.Show("Le fichier TRNSYS.EXE n'a pas été trouvé.", "Fin de la simulation")
         End If

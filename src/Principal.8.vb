@@ -347,16 +347,20 @@ Partial Public Class Principal
         output = Project.Meteo.fichier.Remove(Project.Meteo.fichier.Length - 4, 4)
         output = output.Replace("-", "_")
         NomFichier = Directory_Calcul & "meteo.txt"
-        Using outputfile As StreamWriter = New StreamWriter(NomFichier, False, Encoding.Default)
-            outputfile.Write(My.Resources.ResourceManager.GetObject(output))
-        End Using
+        ' A weather file of the user's (1000) is copied, as in Matlab_Generation_Click.
+        If Project.Meteo.IdStation < 1000 Then
+            Using outputfile As StreamWriter = New StreamWriter(NomFichier, False, Encoding.Default)
+                outputfile.Write(My.Resources.ResourceManager.GetObject(output))
+            End Using
+        Else
+            FileCopy(Project.Meteo.fichier, NomFichier)
+        End If
 
         If File.Exists(Directory_Calcul & "cesci_m.exe") Then
 
             nproc.StartInfo.WorkingDirectory = Directory_Calcul
             nproc.StartInfo.FileName = Directory_Calcul & "cesci_m.exe"
-            ' The first engine is started without waiting. It runs while the deck is written and
-            ' the second engine runs.
+            ' The first engine is started without waiting. It runs while the deck is written.
             nproc.Start()
             rmtpid = nproc.Id
         Else
@@ -365,12 +369,18 @@ Partial Public Class Principal
 
         Call Ecriture_Deck_TRNSYS()
         If My.Settings.TRNSYS_Meteo = 1 Then
+            ' meteo.txt is written again only once the first engine, which reads it, has ended.
+            If nproc.StartInfo.FileName <> "" Then nproc.WaitForExit()
             output = Project.Meteo.fichier.Remove(Project.Meteo.fichier.Length - 4, 4)
             output = output.Replace("-", "_")
             NomFichier = Directory_Calcul & "meteo.txt"
-            Using outputfile As StreamWriter = New StreamWriter(NomFichier, False, Encoding.Default)
-                outputfile.Write(My.Resources.ResourceManager.GetObject(output))
-            End Using
+            If Project.Meteo.IdStation < 1000 Then
+                Using outputfile As StreamWriter = New StreamWriter(NomFichier, False, Encoding.Default)
+                    outputfile.Write(My.Resources.ResourceManager.GetObject(output))
+                End Using
+            Else
+                FileCopy(Project.Meteo.fichier, NomFichier)
+            End If
         End If
 
         ' Quoting keeps a path containing spaces as a single argument.
@@ -504,6 +514,7 @@ Partial Public Class Principal
 
         ' Requires a selected item: index -1 throws. ComboCapteur item i must match Capteurs(i),
         ' which holds because both are filled in the same order.
+        CapteurAffiche = ComboCapteur.SelectedIndex
         TextFabricant.Text = Capteurs(ComboCapteur.SelectedIndex).Fabricant
         TextModele.Text = Capteurs(ComboCapteur.SelectedIndex).NomProduit
         TextTypeCapteur.Text = Capteurs(ComboCapteur.SelectedIndex).TypeCapteur
@@ -553,21 +564,21 @@ Partial Public Class Principal
 
             ' Convert.ToSingle throws on text that isn't a number. Fields assigned before the
             ' failing one keep their new values, and the file is not rewritten.
-            Capteurs(ComboCapteur.SelectedIndex).Fabricant = TextFabricant.Text
-            Capteurs(ComboCapteur.SelectedIndex).NomProduit = TextModele.Text
-            Capteurs(ComboCapteur.SelectedIndex).TypeCapteur = TextTypeCapteur.Text
-            Capteurs(ComboCapteur.SelectedIndex).SHorsTout = Convert.ToSingle(TextSHT.Text)
-            Capteurs(ComboCapteur.SelectedIndex).SEntree = Convert.ToSingle(TextSE.Text)
-            Capteurs(ComboCapteur.SelectedIndex).eta0_SE = Convert.ToSingle(TextEta0.Text)
-            Capteurs(ComboCapteur.SelectedIndex).a1_SE = Convert.ToSingle(TextA1.Text)
-            Capteurs(ComboCapteur.SelectedIndex).a2_SE = Convert.ToSingle(TextA2.Text)
-            Capteurs(ComboCapteur.SelectedIndex).C_SE = Convert.ToSingle(TextC.Text)
-            Capteurs(ComboCapteur.SelectedIndex).b0 = Convert.ToSingle(TextB0.Text)
+            Capteurs(CapteurAffiche).Fabricant = TextFabricant.Text
+            Capteurs(CapteurAffiche).NomProduit = TextModele.Text
+            Capteurs(CapteurAffiche).TypeCapteur = TextTypeCapteur.Text
+            Capteurs(CapteurAffiche).SHorsTout = Convert.ToSingle(TextSHT.Text)
+            Capteurs(CapteurAffiche).SEntree = Convert.ToSingle(TextSE.Text)
+            Capteurs(CapteurAffiche).eta0_SE = Convert.ToSingle(TextEta0.Text)
+            Capteurs(CapteurAffiche).a1_SE = Convert.ToSingle(TextA1.Text)
+            Capteurs(CapteurAffiche).a2_SE = Convert.ToSingle(TextA2.Text)
+            Capteurs(CapteurAffiche).C_SE = Convert.ToSingle(TextC.Text)
+            Capteurs(CapteurAffiche).b0 = Convert.ToSingle(TextB0.Text)
 
-            Capteurs(ComboCapteur.SelectedIndex).CertificatKeymark = TextCertifKeymark.Text
-            Capteurs(ComboCapteur.SelectedIndex).DateKeymark = TextDateCertif.Text
-            Capteurs(ComboCapteur.SelectedIndex).AvisTechnique = TextAvisTechnique.Text
-            Capteurs(ComboCapteur.SelectedIndex).DateAvisTechnique = TextDateAvisTech.Text
+            Capteurs(CapteurAffiche).CertificatKeymark = TextCertifKeymark.Text
+            Capteurs(CapteurAffiche).DateKeymark = TextDateCertif.Text
+            Capteurs(CapteurAffiche).AvisTechnique = TextAvisTechnique.Text
+            Capteurs(CapteurAffiche).DateAvisTechnique = TextDateAvisTech.Text
 
             ' Génération du fichier xml
             Dim srCapt As New StreamWriter(Directory_Data & "Capteurs.xml")

@@ -136,7 +136,7 @@ Partial Public Class Principal
     ''' again, but the checked branch never writes its own source field, so each pass reads the same
     ''' input.
     ''' </summary>
-    Private Sub TextPertes_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextVolume.TextChanged, TextPertes_EpIso.TextChanged, TextPertes_LambdaIso.TextChanged, TextPertes_CR.TextChanged, TextPertes_CE.TextChanged, TextPertes_UA.TextChanged
+    Private Sub TextPertes_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextVolume.TextChanged, TextDiametre.TextChanged, TextPertes_EpIso.TextChanged, TextPertes_LambdaIso.TextChanged, TextPertes_CR.TextChanged, TextPertes_CE.TextChanged, TextPertes_UA.TextChanged
 
         ChangeBallon = True
 

@@ -125,6 +125,11 @@ Partial Public Class Principal
     Dim ChangeBallon As Boolean
     Dim ChangeCapteur As Boolean 'permet de savoir si un changement de capteur a été fait
     ''' <summary>
+    ''' Index of the collector and of the tank shown in Gestion Matériels: the one that their save
+    ''' buttons write, even once the combo has moved to another choice.
+    ''' </summary>
+    Dim CapteurAffiche, BallonAffiche As Integer
+    ''' <summary>
     ''' A DialogResult field starts as DialogResult.None (0) before any dialog has returned a value.
     ''' </summary>
     Dim Result As DialogResult

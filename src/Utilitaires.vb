@@ -474,6 +474,7 @@ Public Module Utilitaires
         ctrl.DrawToBitmap(myBitmap, New Rectangle _
            (0, 0, ctrl.Width, ctrl.Height))
         myBitmap.Save(fileName, ImageFormat.Wmf)
+        myBitmap.Dispose()
     End Sub
 
     ''' <summary>

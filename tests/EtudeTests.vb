@@ -32,8 +32,13 @@ Public Class EtudeTests
     <Fact>
     Public Sub Sauvegarder_PuisOuvrir_RendLaMemeEtude()
         NouvelleEtude()
-        Dim nomme = Path.Combine(Dossier, "Residence des Tilleuls.cesci")
+        Dim nomme = Path.Combine(Dossier, "Etudes", "Residence des Tilleuls.cesci")
         Dim sous = Path.Combine(Dossier, "Etudes", "tilleuls-bis.cesci")
+        ' An unnamed study whose save dialog is cancelled is not saved.
+        For Each menu In {Principal.SauvegarderToolStripMenuItem, Principal.SauvergarderSousToolStripMenuItem1}
+            Assert.Empty(Dialogues(Sub() menu.PerformClick(), dialogue:=Sub(f) f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Cancel").PerformClick()))
+        Next
+        Executer(Sub() Assert.Equal("", Principal.FileNameProject))
         Executer(Sub()
                      Principal.NomProjet.Text = "Residence des Tilleuls"
                      Principal.Ville.Text = "Chambery"

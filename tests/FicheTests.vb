@@ -53,8 +53,8 @@ Public Class FicheTests
                      Assert.Equal(Principal.LabelCO2evite.Text, vu("co2"))
                      Assert.Equal("Noyau de calcul : MATLAB", vu("noyau"))
                  End Sub)
-        Assert.Equal({"Nom de fichier : Fiche Tilleuls_Fiche.wmf"}, messages)
-        Assert.True(New FileInfo(Path.Combine(Dossier, "Fiche Tilleuls_Fiche.wmf")).Length > 0)
+        Assert.Equal({"Nom de fichier : " & Path.Combine(Dossier, "Etudes", "Fiche Tilleuls_Fiche.wmf")}, messages)
+        Assert.True(New FileInfo(Path.Combine(Dossier, "Etudes", "Fiche Tilleuls_Fiche.wmf")).Length > 0)
         Dim ouverte = False
         Dialogues(Sub() Principal.AffichageRapport2.PerformClick(),
                   dialogue:=Sub(f)
@@ -68,9 +68,9 @@ Public Class FicheTests
     Public Sub Export_EcritLEtudeEtSesResultats()
         EtudeCalculee("Export Lilas")
         Executer(Sub() Principal.SauvegarderToolStripMenuItem.PerformClick())
-        Assert.Equal({"Nom de fichier : Export Lilas_Projet.xml"}, Dialogues(Sub() Principal.ExportResultat.PerformClick()))
+        Assert.Equal({"Nom de fichier : " & Path.Combine(Dossier, "Etudes", "Export Lilas_Projet.xml")}, Dialogues(Sub() Principal.ExportResultat.PerformClick()))
         Dim relu As Evredex.ProjectResultat
-        Using lecteur As New StreamReader(Path.Combine(Dossier, "Export Lilas_Projet.xml"))
+        Using lecteur As New StreamReader(Path.Combine(Dossier, "Etudes", "Export Lilas_Projet.xml"))
             relu = DirectCast(New XmlSerializer(GetType(Evredex.ProjectResultat)).Deserialize(lecteur), Evredex.ProjectResultat)
         End Using
         Executer(Sub()

@@ -58,6 +58,12 @@ Public Class GestionTests
             Assert.Contains("<eta0_SE>0.75</eta0_SE>", File.ReadAllText(Path.Combine(propre, "Capteurs.xml")))
             ' Saved: choosing another collector does not ask again.
             Assert.Empty(Dialogues(Sub() Principal.ComboCapteur.SelectedIndex = 0))
+            ' Edits saved on choosing another collector go to the one they were made on.
+            Dialogues(Sub()
+                          Principal.TextModele.Text = "Capteur plan modifié"
+                          Principal.ComboCapteur.SelectedIndex = 1
+                      End Sub, DialogResult.Yes)
+            Executer(Sub() Assert.Equal({"Capteur plan modifié", "Capteur plan 2,5 m²"}, {Principal.Capteurs(0).NomProduit, Principal.Capteurs(1).NomProduit}))
 
             Dialogues(Sub()
                           Principal.ComboCapteur.SelectedIndex = 2
@@ -107,6 +113,9 @@ Public Class GestionTests
                          Principal.TextPertes_LambdaIso.Text = "0.04"
                          Principal.TextPertes_EpIso.Text = "0.05"
                          Assert.Equal({"1.99", "2.15", "0.23"}, {Principal.TextPertes_UA.Text, Principal.TextPertes_CE.Text, Principal.TextPertes_CR.Text})
+                         Principal.TextDiametre.Text = "0.4"
+                         Assert.Equal({"2.25", "2.43", "0.27"}, {Principal.TextPertes_UA.Text, Principal.TextPertes_CE.Text, Principal.TextPertes_CR.Text})
+                         Principal.TextDiametre.Text = "0.5"
 
                          ' Exchanger: 350 W/K per m².
                          Principal.RadioEchSol_Surf.Checked = True
@@ -150,6 +159,13 @@ Public Class GestionTests
             ' Leaving the tab reloads the catalogue into the dwelling tabs.
             Dialogues(Sub() Principal.InfoGene.SelectedTab = Principal.TabPage_Config)
             Executer(Sub() Assert.Equal("Générique : Ballon 200 l converti", Principal.ComboBallon2.Items(1)))
+            ' Edits saved on choosing another tank go to the one they were made on.
+            Dialogues(Sub()
+                          Principal.InfoGene.SelectedTab = Principal.TabPage_Matériel
+                          Principal.TextModeleBallon.Text = "Ballon 200 l renommé"
+                          Principal.ComboBallon.SelectedIndex = 4
+                      End Sub, DialogResult.Yes)
+            Executer(Sub() Assert.Equal({"Ballon 200 l renommé", "Ballon 200 l neuf"}, {Principal.Ballons(0).NomBallon, Principal.Ballons(4).NomBallon}))
         Finally
             RetourADonnees()
         End Try

@@ -86,6 +86,10 @@ Public Class InstallationTests
                      Principal.Azimuth.Text = "-20"
                      Assert.Equal(30.0F, Principal.Project.Collector.Slope)
                      Assert.Equal(-20.0F, Principal.Project.Collector.Azim)
+                     ' A count that is not a number counts as none when another field changes.
+                     Principal.NombreCapteur.Text = "douze"
+                     Principal.Slope.Text = "35"
+                     Assert.Equal(0, Principal.Project.Collector.Nombre)
                  End Sub)
     End Sub
 
@@ -142,6 +146,10 @@ Public Class InstallationTests
                      Principal.ConsoRef1.Text = "68"
                      Valider(Principal.ConsoRef1)
                      Assert.False(Principal.Conso1_Icon.Visible)
+                     ' An empty field counts as 0 l/j.
+                     Principal.ConsoRef1.Text = ""
+                     Valider(Principal.ConsoRef1)
+                     Assert.True(Principal.Conso1_Icon.Visible)
                  End Sub)
     End Sub
 

@@ -47,6 +47,10 @@ Public Class MeteoTests
                      Assert.Equal(44.25F, Principal.Project.Meteo.Latitude)
                      Assert.Equal(bon, Principal.Project.Meteo.fichier)
                      Assert.False(Principal.Project.Meteo.BibliothequeMeteo)
+                     ' Back to the library: its station is the study's climate again.
+                     Cliquer(Principal.RadioButton_DonneesClimatiques_Biblio)
+                     Assert.Equal(13, Principal.Project.Meteo.IdStation)
+                     Assert.Equal("Chambery-14-mtgn.txt", Principal.Project.Meteo.fichier)
                  End Sub)
     End Sub
 

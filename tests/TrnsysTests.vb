@@ -69,6 +69,20 @@ Public Class TrnsysTests
             ' The two engines share one balance: their yearly irradiations agree within rounding.
             Assert.InRange(CInt(champs(1)) - CInt(champs(10)), -1, 1)
         Next
+
+        ' A weather file of the user's is what the engines read, from either button.
+        Dim bon = MeteoTests.EcrireMeteo("bon.txt")
+        Dim meteo = Path.Combine(Dossier, "Calcul", "meteo.txt")
+        Dialogues(Sub()
+                      Principal.InfoGene.SelectedIndex = 0
+                      Ecran.Cliquer(Principal.RadioButton_DonneesClimatiques_Fichier)
+                      Ecran.Cliquer(Principal.Button_SelectionnerFichierClimatique)
+                  End Sub, dialogue:=Sub(f) ChoisirFichier(f, bon))
+        For Each bouton In {Principal.TestMatlabTRNSYS, Principal.CalculTRNSYS}
+            File.WriteAllText(meteo, "")
+            Assert.Empty(Cliquer(bouton))
+            Assert.Equal(File.ReadAllText(bon), File.ReadAllText(meteo))
+        Next
     End Sub
 
 End Class
