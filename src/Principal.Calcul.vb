@@ -13,9 +13,6 @@ Partial Public Class Principal
         Dim ConsoBase As Single
         Dim ValMax, ValMin As Single
         Dim Conso As Single
-        Dim BInf, BSup As Integer
-        BInf = 20
-        BSup = 250
 
         ' Index 0 gives a reference of 0. With no selection (-1) no case matches and the reference
         ' also stays 0, so any positive entry raises the icon.
@@ -99,8 +96,6 @@ Partial Public Class Principal
         ' The tolerance is ±25 % around the reference. For example, 60 l/d accepts 45 to 75.
         ValMin = ConsoBase * 0.75
         ValMax = ConsoBase * 1.25
-        BInf = ValMin
-        BSup = ValMax
 
         ' Empty or non-numeric text counts as 0 l/d, as in Change_Projet.
         Single.TryParse(sender.Text, Conso)
@@ -434,12 +429,11 @@ Partial Public Class Principal
             ' The stream is closed even if a write throws. In that case the deck file stays
             ' partially written.
             If Not objStream Is Nothing Then
-                DirectCast(objStream, IDisposable).Dispose()
+                objStream.Dispose()
             End If
         End Try
     End Sub
     Private Sub CalculTRNSYS_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CalculTRNSYS.Click
-        Dim Idproc As Integer
         Dim exitCode_mod As Integer = -1
         Dim p_TRNSYS As Process
         Dim FichierMeteo As String
@@ -477,7 +471,6 @@ Partial Public Class Principal
 
         If System.IO.File.Exists(My.Settings.TRNSYS_Exe) Then
             p_TRNSYS = Process.Start(My.Settings.TRNSYS_Exe, FileName)
-            Idproc = p_TRNSYS.Id
 
             ' This blocks the form until the simulator ends.
             p_TRNSYS.WaitForExit()

@@ -379,12 +379,11 @@ Partial Public Class Principal
         Project.Logement1.IdBallon = 0
         ' The name uses the same "Fabricant : NomBallon" form as the tank list entries. The other
         ' fields copy the tank's data, so a project saved to file holds its own copy of it.
-        Project.Logement1.NomBallon() = Ballons(Project.Logement1.IdBallon).Fabricant & " : " & Ballons(Project.Logement1.IdBallon).NomBallon
+        Project.Logement1.NomBallon = Ballons(Project.Logement1.IdBallon).Fabricant & " : " & Ballons(Project.Logement1.IdBallon).NomBallon
         Project.Logement1.Vtot = Ballons(Project.Logement1.IdBallon).Vtot
         Project.Logement1.DiamBallon = Ballons(Project.Logement1.IdBallon).DiamBallon
         Project.Logement1.TypeAppoint = Ballons(Project.Logement1.IdBallon).Type_Appoint
         Project.Logement1.UA_bal = Ballons(Project.Logement1.IdBallon).Pertes_UA
-        Project.Logement1.Pos_App = Ballons(Project.Logement1.IdBallon).Pos_App
         Project.Logement1.Pos_App = Ballons(Project.Logement1.IdBallon).Pos_App
         Project.Logement1.P_Relec = Ballons(Project.Logement1.IdBallon).P_Relec
         Project.Logement1.hr_Ech_Sol = Ballons(Project.Logement1.IdBallon).hr_Ech_Sol
@@ -398,12 +397,11 @@ Partial Public Class Principal
         Project.Logement2.TypeLogement = "Type 3"
         Project.Logement2.ConsoRef = 90
         Project.Logement2.IdBallon = 0
-        Project.Logement2.NomBallon() = Ballons(Project.Logement2.IdBallon).Fabricant & " : " & Ballons(Project.Logement2.IdBallon).NomBallon
+        Project.Logement2.NomBallon = Ballons(Project.Logement2.IdBallon).Fabricant & " : " & Ballons(Project.Logement2.IdBallon).NomBallon
         Project.Logement2.Vtot = Ballons(Project.Logement2.IdBallon).Vtot
         Project.Logement2.DiamBallon = Ballons(Project.Logement2.IdBallon).DiamBallon
         Project.Logement2.TypeAppoint = Ballons(Project.Logement2.IdBallon).Type_Appoint
         Project.Logement2.UA_bal = Ballons(Project.Logement2.IdBallon).Pertes_UA
-        Project.Logement2.Pos_App = Ballons(Project.Logement2.IdBallon).Pos_App
         Project.Logement2.Pos_App = Ballons(Project.Logement2.IdBallon).Pos_App
         Project.Logement2.P_Relec = Ballons(Project.Logement2.IdBallon).P_Relec
         Project.Logement2.hr_Ech_Sol = Ballons(Project.Logement2.IdBallon).hr_Ech_Sol
@@ -417,12 +415,11 @@ Partial Public Class Principal
         Project.Logement3.TypeLogement = "Type 3"
         Project.Logement3.ConsoRef = 90
         Project.Logement3.IdBallon = 0
-        Project.Logement3.NomBallon() = Ballons(Project.Logement3.IdBallon).Fabricant & " : " & Ballons(Project.Logement3.IdBallon).NomBallon
+        Project.Logement3.NomBallon = Ballons(Project.Logement3.IdBallon).Fabricant & " : " & Ballons(Project.Logement3.IdBallon).NomBallon
         Project.Logement3.Vtot = Ballons(Project.Logement3.IdBallon).Vtot
         Project.Logement3.DiamBallon = Ballons(Project.Logement3.IdBallon).DiamBallon
         Project.Logement3.TypeAppoint = Ballons(Project.Logement3.IdBallon).Type_Appoint
         Project.Logement3.UA_bal = Ballons(Project.Logement3.IdBallon).Pertes_UA
-        Project.Logement3.Pos_App = Ballons(Project.Logement3.IdBallon).Pos_App
         Project.Logement3.Pos_App = Ballons(Project.Logement3.IdBallon).Pos_App
         Project.Logement3.P_Relec = Ballons(Project.Logement3.IdBallon).P_Relec
         Project.Logement3.hr_Ech_Sol = Ballons(Project.Logement3.IdBallon).hr_Ech_Sol
@@ -436,12 +433,11 @@ Partial Public Class Principal
         Project.Logement4.TypeLogement = "Type 3"
         Project.Logement4.ConsoRef = 90
         Project.Logement4.IdBallon = 0
-        Project.Logement4.NomBallon() = Ballons(Project.Logement4.IdBallon).Fabricant & " : " & Ballons(Project.Logement4.IdBallon).NomBallon
+        Project.Logement4.NomBallon = Ballons(Project.Logement4.IdBallon).Fabricant & " : " & Ballons(Project.Logement4.IdBallon).NomBallon
         Project.Logement4.Vtot = Ballons(Project.Logement4.IdBallon).Vtot
         Project.Logement4.DiamBallon = Ballons(Project.Logement4.IdBallon).DiamBallon
         Project.Logement4.TypeAppoint = Ballons(Project.Logement4.IdBallon).Type_Appoint
         Project.Logement4.UA_bal = Ballons(Project.Logement4.IdBallon).Pertes_UA
-        Project.Logement4.Pos_App = Ballons(Project.Logement4.IdBallon).Pos_App
         Project.Logement4.Pos_App = Ballons(Project.Logement4.IdBallon).Pos_App
         Project.Logement4.P_Relec = Ballons(Project.Logement4.IdBallon).P_Relec
         Project.Logement4.hr_Ech_Sol = Ballons(Project.Logement4.IdBallon).hr_Ech_Sol

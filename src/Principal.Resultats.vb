@@ -46,7 +46,7 @@ Partial Public Class Principal
         Me.ChartECS.Series(0).Points.Clear()
         Me.LabelCO2evite.Text = ""
 
-        Dim i, j As Integer
+        Dim i As Integer
         Dim value As Single
         For i = 0 To 11
             ' Flooring before dropping the sign rounds negative values away from zero: -3.2
@@ -159,8 +159,6 @@ Partial Public Class Principal
         Dim srXML As StreamWriter
         Dim mySerializerProjet As XmlSerializer
         Dim myStreamReader_XML As StreamReader
-        Dim rmtpid As Integer
-        Dim status As Integer = (-1)
 
         srXML = New StreamWriter(Directory_Calcul & "FichierMatlab.xml")   ' génération des données d'entrée matlab en XML
         mySerializerProjet = New XmlSerializer(Project.GetType)
@@ -203,7 +201,6 @@ Partial Public Class Principal
             nproc.StartInfo.WorkingDirectory = Directory_Calcul
             nproc.StartInfo.FileName = Directory_Calcul & "cesci_m.exe"
             nproc.Start()
-            rmtpid = nproc.Id
 
             ProgressBar1.Value = 0
 
@@ -247,7 +244,6 @@ Partial Public Class Principal
 
             Loop
             If nproc.HasExited = True Then
-                status = nproc.ExitCode
                 ProgressBar1.Visible = False
                 ChargementNoyauCalcul.Visible = False
 
@@ -301,11 +297,10 @@ Partial Public Class Principal
         Dim mySerializer As XmlSerializer
 
         Dim nom As String = FileNameProject
-        Dim xx As Integer = nom.Length
         ' Drops the last six characters of the project file name: "abcdef.ghijk" gives
         ' "abcdef_Projet.xml". A name of six characters or fewer is kept whole.
-        If xx > 6 Then
-            nom = nom.Remove(xx - 6, 6)
+        If nom.Length > 6 Then
+            nom = nom.Remove(nom.Length - 6, 6)
         End If
 
         nom &= "_Projet.xml"
@@ -331,12 +326,10 @@ Partial Public Class Principal
 
         Dim NomFichier, output As String
         Dim nproc As New Process
-        Dim newprocess As New Process
+        Dim newprocess As Process
         Dim srXML As StreamWriter
         Dim mySerializerProjet As XmlSerializer
         Dim myStreamReader_XML As StreamReader
-        Dim rmtpid As Integer
-        Dim status As Integer = (-1)
 
         srXML = New StreamWriter(Directory_Calcul & "FichierMatlab.xml")   ' génération des données d'entrée matlab en XML
         mySerializerProjet = New XmlSerializer(Project.GetType)
@@ -362,7 +355,6 @@ Partial Public Class Principal
             nproc.StartInfo.FileName = Directory_Calcul & "cesci_m.exe"
             ' The first engine is started without waiting. It runs while the deck is written.
             nproc.Start()
-            rmtpid = nproc.Id
         Else
             MessageBox.Show("Le fichier CESCI_M.EXE n'a pas été trouvé.", "Fin de la simulation")
         End If
@@ -390,14 +382,9 @@ Partial Public Class Principal
         If File.Exists(My.Settings.TRNSYS_Exe) Then
 
             newprocess = Process.Start(My.Settings.TRNSYS_Exe, FileName)
-            rmtpid = newprocess.Id
 
             ' Blocks the form until the second engine exits.
             newprocess.WaitForExit()
-
-            If newprocess.HasExited = True Then
-                status = newprocess.ExitCode
-            End If
         Else
             MessageBox.Show("Le fichier TRNSYS.EXE n'a pas été trouvé.", "Fin de la simulation")
         End If

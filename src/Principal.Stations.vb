@@ -1,7 +1,6 @@
 Imports System.IO
 Imports System.Xml
 Imports System.Xml.Serialization
-Imports evredex2
 
 Partial Public Class Principal
     Inherits System.Windows.Forms.Form

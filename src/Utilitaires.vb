@@ -102,7 +102,7 @@ Public Module Utilitaires
 
         Finally
             If SR IsNot Nothing Then
-                CType(SR, IDisposable).Dispose()
+                SR.Dispose()
             End If
         End Try
 
@@ -335,7 +335,7 @@ Public Module Utilitaires
             If NbreLigne > 0 Then TempExtMoy = TempExtMoy / NbreLigne
         Finally
             If SR IsNot Nothing Then
-                CType(SR, IDisposable).Dispose()
+                SR.Dispose()
             End If
         End Try
 
@@ -389,12 +389,12 @@ Public Module Utilitaires
 
             Finally
                 If SW IsNot Nothing Then
-                    CType(SW, IDisposable).Dispose()
+                    SW.Dispose()
                 End If
             End Try
         Finally
             If SR IsNot Nothing Then
-                CType(SR, IDisposable).Dispose()
+                SR.Dispose()
             End If
         End Try
 
