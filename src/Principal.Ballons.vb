@@ -248,8 +248,8 @@ Partial Public Class Principal
             Ballons(BallonAffiche).TconsAppoint = Convert.ToSingle(Text_TCons_App.Text)
             'Ecriture dans le fichier xml
             Dim FLUX As New StreamWriter(Directory_Data & "Ballons.xml")
-            Dim reader As New XmlSerializer(GetType(List(Of Ballon)))
-            reader.Serialize(FLUX, Ballons)
+            Dim mySerializerBallon As New XmlSerializer(GetType(List(Of Ballon)))
+            mySerializerBallon.Serialize(FLUX, Ballons)
             FLUX.Close()
             ' Cleared so that ComboBallon_SelectedIndexChanged does not ask again about edits that
             ' were just saved.
@@ -354,8 +354,8 @@ Partial Public Class Principal
         Ballons.Add(Ballon)
         'Ecriture dans le fichier xml
         Dim FLUX As New StreamWriter(Directory_Data & "Ballons.xml")
-        Dim reader As New XmlSerializer(GetType(List(Of Ballon)))
-        reader.Serialize(FLUX, Ballons)
+        Dim mySerializerBallon As New XmlSerializer(GetType(List(Of Ballon)))
+        mySerializerBallon.Serialize(FLUX, Ballons)
         FLUX.Close()
         'Affichage dans les combobox
         ComboBallon.Items.Add(Ballon.Fabricant & " : " & Ballon.NomBallon)

@@ -177,7 +177,7 @@ Partial Public Class Principal
         Dim i, j As Integer
         Dim valeur_resultat As Single
         Dim energie_sol_exploitable As Single
-        Dim temps As Single
+        Dim appoint_restant As Single
         '***********************************************************
         '*            ECRITURE DES RESULTATS                       *
         '***********************************************************
@@ -257,13 +257,13 @@ Partial Public Class Principal
             ' kW × hours gives kWh. For example, 0.84 × 744 ≈ 625 for January.
             energie_sol_exploitable = somme_transfert_ballon * intervalle
 
-            temps = Resultat.appoint_ballon(i) - energie_sol_exploitable
+            appoint_restant = Resultat.appoint_ballon(i) - energie_sol_exploitable
             ' The exploitable tank loss can cover at most the whole backup, never make it
             ' negative.
-            If temps < 0 Then temps = 0
+            If appoint_restant < 0 Then appoint_restant = 0
             ' Useful solar energy is the real demand minus the backup that remains after the
             ' exploitable tank loss.
-            Resultat.EnergieSolaireUtile(i) = Int(Resultat.besoin_ECS_reel(i) - temps)
+            Resultat.EnergieSolaireUtile(i) = Int(Resultat.besoin_ECS_reel(i) - appoint_restant)
         Next
         Affichage_resultats()
     End Sub
@@ -436,8 +436,8 @@ Partial Public Class Principal
     Private Sub CalculTRNSYS_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CalculTRNSYS.Click
         Dim exitCode_mod As Integer = -1
         Dim p_TRNSYS As Process
+        Dim NomRessource As String
         Dim FichierMeteo As String
-        Dim FileMeteo As String
 
         ' The project must be refreshed from the form before the deck is written, and old results
         ' cleared before new ones are read.
@@ -450,17 +450,17 @@ Partial Public Class Principal
 
             ' Drops the 4-character extension and replaces hyphens with underscores to get the
             ' resource name. For example, "ab-cd.txt" becomes "ab_cd".
-            FichierMeteo = Project.Meteo.fichier.Remove(Project.Meteo.fichier.Length - 4, 4)
-            FichierMeteo = FichierMeteo.Replace("-", "_")
-            FileMeteo = Directory_Calcul & "meteo.txt"
+            NomRessource = Project.Meteo.fichier.Remove(Project.Meteo.fichier.Length - 4, 4)
+            NomRessource = NomRessource.Replace("-", "_")
+            FichierMeteo = Directory_Calcul & "meteo.txt"
 
             ' A weather file of the user's (1000) is copied, as for the MATLAB kernel.
             If Project.Meteo.IdStation < 1000 Then
-                Using writer As StreamWriter = New StreamWriter(FileMeteo, False, System.Text.Encoding.Default)
-                    writer.Write(My.Resources.ResourceManager.GetObject(FichierMeteo))
+                Using writer As StreamWriter = New StreamWriter(FichierMeteo, False, System.Text.Encoding.Default)
+                    writer.Write(My.Resources.ResourceManager.GetObject(NomRessource))
                 End Using
             Else
-                FileCopy(Project.Meteo.fichier, FileMeteo)
+                FileCopy(Project.Meteo.fichier, FichierMeteo)
             End If
 
         End If

@@ -226,7 +226,7 @@ Partial Public Class Principal
     Private Sub EffaceFichiersInutiles()
         ' Effacement des fichiers inutiles
 
-        Dim ReferenceMeteo, Matlab, Trnsys, Cesci As Integer
+        Dim ReferenceMeteo, Matlab, Noyau, ProfilECS As Integer
         Dim filenames As String() = Directory.GetFiles(Directory_Calcul, "*.*")
 
         For Each FileName As String In filenames
@@ -234,9 +234,9 @@ Partial Public Class Principal
             ' the four names appears anywhere in its path, folder part included.
             ReferenceMeteo = FileName.IndexOf("France.dat")
             Matlab = FileName.IndexOf("CESCI__v18_IHM_FL_codegen_win32.dll")
-            Trnsys = FileName.IndexOf("cesci_m.exe")
-            Cesci = FileName.IndexOf("ProfilECS_NordEtSud.txt")
-            If ReferenceMeteo = -1 And Matlab = -1 And Trnsys = -1 And Cesci = -1 Then
+            Noyau = FileName.IndexOf("cesci_m.exe")
+            ProfilECS = FileName.IndexOf("ProfilECS_NordEtSud.txt")
+            If ReferenceMeteo = -1 And Matlab = -1 And Noyau = -1 And ProfilECS = -1 Then
                 File.Delete(FileName)
             End If
 

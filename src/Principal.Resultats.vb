@@ -154,7 +154,7 @@ Partial Public Class Principal
     Private Sub Matlab_Generation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Matlab_Generation.Click
 
 
-        Dim FichierMeteo, FileName_Output, output As String
+        Dim FichierMeteo, FileName_Output, NomRessource As String
         Dim nproc As New Process
         Dim srXML As StreamWriter
         Dim mySerializerProjet As XmlSerializer
@@ -179,12 +179,12 @@ Partial Public Class Principal
         ' Other stations are copied from their file path.
         If Project.Meteo.IdStation < 1000 Then
             ' The file name must have at least four characters, or Remove throws.
-            output = Project.Meteo.fichier.Remove(Project.Meteo.fichier.Length - 4, 4)
-            output = output.Replace("-", "_")
+            NomRessource = Project.Meteo.fichier.Remove(Project.Meteo.fichier.Length - 4, 4)
+            NomRessource = NomRessource.Replace("-", "_")
             Using outputfile As StreamWriter = New StreamWriter(FichierMeteo, False, Encoding.Default)
                 ' GetObject returns Nothing for an unknown name, and writing Nothing leaves
                 ' meteo.txt empty.
-                outputfile.Write(My.Resources.ResourceManager.GetObject(output))
+                outputfile.Write(My.Resources.ResourceManager.GetObject(NomRessource))
             End Using
         Else
             FileCopy(Project.Meteo.fichier, FichierMeteo)
@@ -324,7 +324,7 @@ Partial Public Class Principal
     Private Sub TestMatlabTRNSYS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TestMatlabTRNSYS.Click
 
 
-        Dim NomFichier, output As String
+        Dim NomFichier, NomRessource As String
         Dim nproc As New Process
         Dim newprocess As Process
         Dim srXML As StreamWriter
@@ -337,13 +337,13 @@ Partial Public Class Principal
         mySerializerProjet.Serialize(srXML, Project)
         srXML.Close()
 
-        output = Project.Meteo.fichier.Remove(Project.Meteo.fichier.Length - 4, 4)
-        output = output.Replace("-", "_")
+        NomRessource = Project.Meteo.fichier.Remove(Project.Meteo.fichier.Length - 4, 4)
+        NomRessource = NomRessource.Replace("-", "_")
         NomFichier = Directory_Calcul & "meteo.txt"
         ' A weather file of the user's (1000) is copied, as in Matlab_Generation_Click.
         If Project.Meteo.IdStation < 1000 Then
             Using outputfile As StreamWriter = New StreamWriter(NomFichier, False, Encoding.Default)
-                outputfile.Write(My.Resources.ResourceManager.GetObject(output))
+                outputfile.Write(My.Resources.ResourceManager.GetObject(NomRessource))
             End Using
         Else
             FileCopy(Project.Meteo.fichier, NomFichier)
@@ -363,12 +363,12 @@ Partial Public Class Principal
         If My.Settings.TRNSYS_Meteo = 1 Then
             ' meteo.txt is written again only once the first engine, which reads it, has ended.
             If nproc.StartInfo.FileName <> "" Then nproc.WaitForExit()
-            output = Project.Meteo.fichier.Remove(Project.Meteo.fichier.Length - 4, 4)
-            output = output.Replace("-", "_")
+            NomRessource = Project.Meteo.fichier.Remove(Project.Meteo.fichier.Length - 4, 4)
+            NomRessource = NomRessource.Replace("-", "_")
             NomFichier = Directory_Calcul & "meteo.txt"
             If Project.Meteo.IdStation < 1000 Then
                 Using outputfile As StreamWriter = New StreamWriter(NomFichier, False, Encoding.Default)
-                    outputfile.Write(My.Resources.ResourceManager.GetObject(output))
+                    outputfile.Write(My.Resources.ResourceManager.GetObject(NomRessource))
                 End Using
             Else
                 FileCopy(Project.Meteo.fichier, NomFichier)

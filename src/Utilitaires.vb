@@ -38,7 +38,7 @@ Public Module Utilitaires
         Dim ContenuChamp As String
 
         Dim ContenuEnregist As String
-        Dim buffer As Integer
+        Dim LongueurLigne As Integer
 
         Try
 
@@ -55,11 +55,11 @@ Public Module Utilitaires
             ' line with more fields than they hold raises IndexOutOfRangeException.
             Do
                 ContenuEnregist = SR.ReadLine()
-                buffer = Len(ContenuEnregist)
+                LongueurLigne = Len(ContenuEnregist)
                 j = 0
                 ContenuChamp = ""
 
-                For i = 0 To buffer - 1
+                For i = 0 To LongueurLigne - 1
                     CarL = ContenuEnregist.Chars(i)
 
                     Select Case CarL
@@ -142,7 +142,7 @@ Public Module Utilitaires
         Dim NumDeLigne, NumDeJour, IrrGHS, IrrDHS, TempExt, HumRel, TempEau As Single
         Dim j As Integer
         Dim ContenuEnreg As String
-        Dim buffer, LigneATraiter As Integer
+        Dim LongueurLigne, LigneATraiter As Integer
 
 
         Dim SR As StreamReader
@@ -153,11 +153,11 @@ Public Module Utilitaires
             ' one, so only the last one found is reported.
             Do
                 ContenuEnreg = SR.ReadLine()
-                buffer = Len(ContenuEnreg)
+                LongueurLigne = Len(ContenuEnreg)
                 j = 0
                 ContenuChamp = ""
 
-                For i = 0 To buffer - 1
+                For i = 0 To LongueurLigne - 1
                     CarL = ContenuEnreg.Chars(i)
 
                     Select Case CarL
