@@ -158,11 +158,6 @@ Partial Public Class AffichageResultats
         Next
 
 
-        For i = 0 To 11
-            Me.DataGridResultatsMensuels.Rows(i).Height = 28
-        Next
-
-
         ' Copying the label's text keeps the same wording and rounding as the main window, rather
         ' than formatting the value again.
         LabelCO2evite.Text = Principal.LabelCO2evite.Text

@@ -376,7 +376,7 @@ Partial Public Class Principal
         End If
 
         ' Quoting keeps a path containing spaces as a single argument.
-        FileName = Chr(34) & Directory_Calcul & "CESCI.dck" & Chr(34) & " /n"
+        FileName = """" & Directory_Calcul & "CESCI.dck" & """ /n"
 
 
         If File.Exists(My.Settings.TRNSYS_Exe) Then
