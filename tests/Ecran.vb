@@ -18,6 +18,7 @@ Public Module Ecran
     Private fenetre As Evredex.Principal
     Private fin As Boolean
     Private ReadOnly vus As New HashSet(Of Form)
+    Private affichage As IntPtr
 
     ''' <summary>The default instance that AffichageResultats reads: My.Forms keeps one per thread, this is the program thread's.</summary>
     Public ReadOnly Property Principal As Evredex.Principal
@@ -99,6 +100,13 @@ Public Module Ecran
 
     Private Sub Demarrer()
         If hote IsNot Nothing Then Return
+        ' Mono's forms fail for good if the display refuses their first connection, as it now and then did just after xvfb-run started it:
+        ' connect first, waiting for it, and keep this connection open so that the display does not reset between two clients.
+        For essai = 1 To 50
+            affichage = XOpenDisplay(IntPtr.Zero)
+            If affichage <> IntPtr.Zero Then Exit For
+            Thread.Sleep(100)
+        Next
         Dim pret As New ManualResetEvent(False)
         Dim fil As New Thread(Sub()
                                   hote = New Form With {.ShowInTaskbar = False}
@@ -122,6 +130,8 @@ Public Module Ecran
                                                          End Sub
         Executer(AddressOf Ouvrir)
     End Sub
+
+    Private Declare Function XOpenDisplay Lib "libX11" (ByVal nom As IntPtr) As IntPtr
 
     ''' <summary>Lays the program's folders (Data/, Calcul/, TRNSYS/) in a folder of the tests' own and starts Principal from it.</summary>
     Private Sub Ouvrir()
